@@ -15,17 +15,15 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' CSng throws InvalidCastException when priceTextBox is empty or non-numeric, and reads the
+    ''' CDbl throws InvalidCastException when priceTextBox is empty or non-numeric, and reads the
     ''' text using the current culture.
     ''' </summary>
     Private Sub calcButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calcButton.Click
-        ' The Single is widened to Double for the multiply, so the shown result can carry extra
-        ' rounding digits.
-        Dim price As Single
+        Dim price As Double
         Dim taxprice As Double
 
         ' priceTextBox に入力された値を取得して price に代入する
-        price = CSng(priceTextBox.Text)
+        price = CDbl(priceTextBox.Text)
 
         ' taxprice = price * 1.05
         taxprice = price * 1.05
