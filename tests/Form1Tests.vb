@@ -1,0 +1,39 @@
+Public Class Form1Tests
+    Private ReadOnly form As New Form1()
+
+    Public Sub New()
+        Thread.CurrentThread.CurrentCulture = CultureInfo.InvariantCulture
+        form.Show()
+    End Sub
+
+    Private Function Box(name As String) As Control
+        Return form.Controls(name)
+    End Function
+
+    Private Sub Click(name As String)
+        CType(form.Controls(name), Button).PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub CalculateShowsPriceTimesTax()
+        Box("priceTextBox").Text = "19.99"
+        Click("calcButton")
+        Assert.Equal("20.9895", Box("taxTextBox").Text)
+    End Sub
+
+    <Fact>
+    Public Sub ClearEmptiesBothBoxes()
+        Box("priceTextBox").Text = "1000"
+        Box("taxTextBox").Text = "1050"
+        Click("clearButton")
+        Assert.Equal("", Box("priceTextBox").Text)
+        Assert.Equal("", Box("taxTextBox").Text)
+    End Sub
+
+    <Fact>
+    Public Sub CalculateWithEmptyPriceThrowsAndKeepsResult()
+        Box("taxTextBox").Text = "1050"
+        Assert.Throws(Of InvalidCastException)(Sub() Click("calcButton"))
+        Assert.Equal("1050", Box("taxTextBox").Text)
+    End Sub
+End Class
