@@ -15,14 +15,18 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' CDbl throws InvalidCastException when priceTextBox is empty or non-numeric, and reads the
-    ''' text using the current culture.
+    ''' When priceTextBox is empty or non-numeric, a message is shown and nothing is calculated.
+    ''' CDbl reads the text using the current culture.
     ''' </summary>
     Private Sub calcButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles calcButton.Click
         Dim price As Double
         Dim taxprice As Double
 
         ' priceTextBox に入力された値を取得して price に代入する
+        If Not IsNumeric(priceTextBox.Text) Then
+            System.Windows.Forms.MessageBox.Show("金額には数値を入力してください。")
+            Exit Sub
+        End If
         price = CDbl(priceTextBox.Text)
 
         ' taxprice = price * 1.05

@@ -31,9 +31,17 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub CalculateWithEmptyPriceThrowsAndKeepsResult()
+    Public Sub CalculateWithEmptyPriceShowsMessageAndKeepsResult()
+        Dim shown As Form = Nothing
+        Dim timer As New Windows.Forms.Timer With {.Interval = 200}
+        AddHandler timer.Tick, Sub()
+                                   shown = Application.OpenForms.OfType(Of Form).LastOrDefault(Function(f) TypeOf f IsNot Form1)
+                                   If shown IsNot Nothing Then timer.Stop() : shown.Close()
+                               End Sub
         Box("taxTextBox").Text = "1050"
-        Assert.Throws(Of InvalidCastException)(Sub() Click("calcButton"))
+        timer.Start()
+        Click("calcButton")
+        Assert.NotNull(shown)
         Assert.Equal("1050", Box("taxTextBox").Text)
     End Sub
 End Class
