@@ -22,11 +22,12 @@ Public Class Form1
         Dim price As Double
         Dim taxprice As Double
 
-        ' priceTextBox に入力された値を取得して price に代入する
         If Not IsNumeric(priceTextBox.Text) Then
             System.Windows.Forms.MessageBox.Show("金額には数値を入力してください。")
             Exit Sub
         End If
+
+        ' priceTextBox に入力された値を取得して price に代入する
         price = CDbl(priceTextBox.Text)
 
         ' taxprice = price * 1.05
