@@ -11,7 +11,7 @@ Public Class Form1Tests
     End Function
 
     Private Sub Click(name As String)
-        CType(form.Controls(name), Button).PerformClick()
+        CType(Box(name), Button).PerformClick()
     End Sub
 
     <Fact>
